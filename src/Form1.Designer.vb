@@ -1,0 +1,63 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CriticalHit As System.Windows.Forms.CheckBox
+    Friend WithEvents HoldItemBonus As System.Windows.Forms.ComboBox
+    Friend WithEvents Defense As System.Windows.Forms.ComboBox
+    Friend WithEvents Attacks As System.Windows.Forms.ComboBox
+    Friend WithEvents AttackPower As System.Windows.Forms.ComboBox
+    Friend WithEvents DefenseType2 As System.Windows.Forms.ComboBox
+    Friend WithEvents DefenseType As System.Windows.Forms.ComboBox
+    Friend WithEvents AttackType As System.Windows.Forms.ComboBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents HPDrained As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents MoveSame As System.Windows.Forms.RadioButton
+    Friend WithEvents Move1of2 As System.Windows.Forms.RadioButton
+    Friend WithEvents MoveDiff As System.Windows.Forms.RadioButton
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents SpecialMove As System.Windows.Forms.RadioButton
+    Friend WithEvents MinusSpecialMove As System.Windows.Forms.RadioButton
+    Friend WithEvents NoSpecialMove As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents OpponentsHP As System.Windows.Forms.ComboBox
+    Friend WithEvents HPRemaining As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents TimesMoveHit As System.Windows.Forms.ComboBox
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents HPBar As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents BarUpdateSpeed As System.Windows.Forms.ComboBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents TotHP As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents SpDefense As System.Windows.Forms.ComboBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents LowHPTraitBonus As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents NatureNeutral As System.Windows.Forms.RadioButton
+    Friend WithEvents NatureBoost As System.Windows.Forms.RadioButton
+    Friend WithEvents NatureReduction As System.Windows.Forms.RadioButton
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents RandomNumber As System.Windows.Forms.ComboBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents OffBoostNo As System.Windows.Forms.RadioButton
+    Friend WithEvents OffNatureBoost As System.Windows.Forms.RadioButton
+    Friend WithEvents OffNatureReduction As System.Windows.Forms.RadioButton
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+
+End Class
