@@ -27,7 +27,7 @@ Partial Public Class Form1
     ''' Every input change recalculates from the current values of all controls. A new input control
     ''' must be added to one of these Handles lists, or changing it will not refresh the result.
     ''' </summary>
-    Private Sub AttackType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AttackType.SelectedIndexChanged, Level.SelectedIndexChanged
+    Private Sub AttackType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AttackType.SelectedIndexChanged, Level.SelectedIndexChanged, Button1.Click
         Attack()
     End Sub
 
