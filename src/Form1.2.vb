@@ -91,4 +91,20 @@ Partial Public Class Form1
         Attack()
     End Sub
 
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        ' One HP a tick toward oppohp, down after a hit and up when a new result leaves more HP.
+        If HPProg.Value > oppohp Then
+            HPProg.Value = HPProg.Value - 1
+        ElseIf HPProg.Value < oppohp Then
+            HPProg.Value = HPProg.Value + 1
+        End If
+        HPBar.Text = HPProg.Value
+        If HPProg.Value = oppohp Then Timer2.Enabled = False
+    End Sub
+
+    Private Sub BarUpdateSpeed_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BarUpdateSpeed.SelectedIndexChanged
+        ' The chosen item is the bar's milliseconds per HP step.
+        Timer2.Interval = Val(BarUpdateSpeed.Text)
+    End Sub
+
 End Class

@@ -100,4 +100,24 @@ Public Class Form1Tests
         f.Button1.PerformClick()
         Assert.Equal("3", f.HPDrained.Text)
     End Sub
+
+    <Fact>
+    Public Sub HPBarFollowsTheHPLeftDownAndUp()
+        f.BarUpdateSpeed.SelectedIndex = 0
+        Calculate("Normal", "Normal", "")
+        Pump(Function() Not f.Timer2.Enabled)
+        Assert.Equal(63, f.HPProg.Value)
+        Assert.Equal("63", f.HPBar.Text)
+        f.RandomNumber.Text = ""
+        f.Button1.PerformClick()
+        Pump(Function() Not f.Timer2.Enabled)
+        Assert.Equal(100, f.HPProg.Value)
+        Assert.Equal("100", f.HPBar.Text)
+    End Sub
+
+    <Fact>
+    Public Sub BarSpeedSetsTheTimerInterval()
+        f.BarUpdateSpeed.SelectedIndex = 3
+        Assert.Equal(100, f.Timer2.Interval)
+    End Sub
 End Class
