@@ -117,7 +117,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub BarSpeedSetsTheTimerInterval()
-        f.BarUpdateSpeed.SelectedIndex = 3
-        Assert.Equal(100, f.Timer2.Interval)
+        f.BarUpdateSpeed.SelectedIndex = 2
+        Assert.Equal(50, f.Timer2.Interval)
     End Sub
 End Class
