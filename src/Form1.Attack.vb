@@ -6,12 +6,12 @@ Partial Public Class Form1
     ''' <summary>
     ''' Runs one damage calculation from the form's inputs. It writes the result to oppohp,
     ''' HPProg.Maximum, HPRemaining, HPDrained and TotHP, then enables Timer2. Nothing is read or
-    ''' changed unless invar is True.
+    ''' changed unless ready is True.
     ''' </summary>
     Sub Attack()
-        ' While invar is False this branch is empty, so a call leaves every field and control as
+        ' While ready is False this branch is empty, so a call leaves every field and control as
         ' it was.
-        If invar = False Then
+        If ready = False Then
 
         Else
             Dim Damage As Single

@@ -69,8 +69,8 @@ Partial Public Class Form1
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Disabling the timer before calling Attack gives one tick per enabling, so Attack runs
-        ' with invar True once each time Timer1 is started.
-        invar = True
+        ' with ready True once each time Timer1 is started.
+        ready = True
         Timer1.Enabled = False
         Attack()
     End Sub

@@ -42,6 +42,6 @@ Partial Public Class Form1
     ''' <summary>
     ''' At class level Dim makes these Private fields, starting at False and 0.
     ''' </summary>
-    Dim invar As Boolean
+    Dim ready As Boolean
     Dim oppohp As Integer
 End Class
