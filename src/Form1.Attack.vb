@@ -636,10 +636,8 @@ Partial Public Class Form1
                             Type2 = Type2 * 0.5
                     End Select
             End Select
-            Dim Criticalhitbonus As Integer
             Dim MoveAttack As Single
             Dim HPTotal, HPLeft As Integer
-            Criticalhitbonus = 1
             ' Damage restarts at 1 here, so only the checkbox, random, item and type factors below
             ' feed the formula.
             Damage = 1
