@@ -2,9 +2,8 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Each assignment raises SelectedIndexChanged and so runs Attack, up to thirteen times
-        ' during load. Combo boxes set further down still have SelectedIndex -1 at that point, so
-        ' Attack sees them as unselected.
+        ' Each assignment raises SelectedIndexChanged and so calls Attack, up to thirteen times
+        ' during load. Attack does nothing yet: ready stays False until Timer1's first tick.
         AttackType.SelectedIndex = 0
         DefenseType.SelectedIndex = 0
         DefenseType2.SelectedIndex = 0
